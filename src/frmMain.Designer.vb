@@ -177,6 +177,7 @@ Partial Class frmMain
         '
         'gravity
         '
+        Me.gravity.Enabled = True
         Me.gravity.Interval = 50
         '
         'lblCharX
