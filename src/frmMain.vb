@@ -16,27 +16,33 @@ Public Class frmMain
     Private Sub frmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         lblKeyNum.Text = CStr(e.KeyValue)
         key = CInt(lblKeyNum.Text)
+        Dim old As Image = picCharacter.Image
         ' Key values 37 to 40 are the Left, Up, Right and Down arrow keys.
         If key = 37 Then
             status = "left"
             picCharacter.Image = Image.FromFile("charMOVELEFTA.gif")
             picCharacter.Left -= 8
+            gravity.Enabled = True
         End If
         If key = 38 Then
             status = "up"
             picCharacter.Image = Image.FromFile("charJUMP.gif")
             picCharacter.Top -= 32
+            gravity.Enabled = True
         End If
         If key = 39 Then
             status = "right"
             picCharacter.Image = Image.FromFile("charMOVERIGHTA.gif")
             picCharacter.Left += 8
+            gravity.Enabled = True
         End If
         If key = 40 Then
             status = "down"
             picCharacter.Image = Image.FromFile("charBACKA.gif")
             picCharacter.Top += 8
         End If
+        ' The sprite just replaced was loaded from its file, which stays locked until it is disposed.
+        If Not picCharacter.Image Is old Then old.Dispose()
 
         lblDirection.Text = status
         lblCharHeight.Text = CStr(picCharacter.Height)
@@ -109,6 +115,7 @@ Public Class frmMain
             picCharacter.Visible = False
             picCharacter.Left = 528
             picCharacter.Top = 48
+            gravity.Enabled = False
             picCharacter.Visible = True
             lblHidder1.Visible = False
             ' Restores the designer height so the next run starts the same.

@@ -81,6 +81,9 @@ Public Class FrmMainTests
             form.Show()
             Dim padStart As Point = form.picTeleTop1.Location
             Dim highest As Integer = padStart.Y
+            ' Off the first floor, so gravity is running when the character is beamed.
+            form.picCharacter.Location = New Point(300, 200)
+            form.Press(Keys.Right)
             form.ClickPad()
             PumpUntil(Function()
                           highest = Math.Min(highest, form.picTeleTop1.Top)
@@ -91,6 +94,7 @@ Public Class FrmMainTests
             Assert.Equal(padStart, form.picTeleTop1.Location)
             Assert.Equal(New Point(528, 48), form.picCharacter.Location)
             Assert.True(form.picCharacter.Visible)
+            Assert.False(form.gravity.Enabled)
             Assert.False(form.lblHidder1.Visible)
             Assert.Equal(8, form.lblHidder1.Height)
         End Using
@@ -98,7 +102,7 @@ Public Class FrmMainTests
 
     <Fact>
     Sub GravityLandsTheCharacterOnTheFirstFloor()
-        Using form As New frmMain
+        Using form As New TestForm
             form.Show()
             PumpUntil(Function() Not form.gravity.Enabled)
             Assert.False(form.gravity.Enabled)
@@ -107,6 +111,15 @@ Public Class FrmMainTests
             Assert.Equal("False", form.lblCond1.Text)
             Assert.Equal("True", form.lblCond2.Text)
             Assert.Equal("47", form.lblCharY.Text)
+            ' A jump falls back onto the floor.
+            form.Press(Keys.Up)
+            PumpUntil(Function() Not form.gravity.Enabled)
+            Assert.Equal(47, form.picCharacter.Top)
+            ' Walking off the floor's right end falls.
+            form.picCharacter.Left = form.picFloor1.Right - 8
+            form.Press(Keys.Right)
+            PumpUntil(Function() form.picCharacter.Top > 100)
+            Assert.True(form.picCharacter.Top > 100)
         End Using
     End Sub
 
