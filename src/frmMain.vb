@@ -83,7 +83,7 @@ Public Class frmMain
         picCharacter.Top += 5
     End Sub
 
-    Private Sub PictureBox31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picTeleTop1.Click
+    Private Sub picTeleTop1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picTeleTop1.Click
         teletopup.Enabled = True
     End Sub
     ''' <summary>
