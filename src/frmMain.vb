@@ -15,7 +15,7 @@ Public Class frmMain
     Private status As String
     Private Sub frmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         lblKeyNum.Text = CStr(e.KeyValue)
-        key = CInt(lblKeyNum.Text)
+        key = e.KeyValue
         Dim old As Image = picCharacter.Image
         ' Key values 37 to 40 are the Left, Up, Right and Down arrow keys.
         If key = 37 Then
