@@ -17,26 +17,25 @@ Public Class frmMain
         lblKeyNum.Text = CStr(e.KeyValue)
         key = e.KeyValue
         Dim old As Image = picCharacter.Image
-        ' Key values 37 to 40 are the Left, Up, Right and Down arrow keys.
-        If key = 37 Then
+        If key = Keys.Left Then
             status = "left"
             picCharacter.Image = Image.FromFile("charMOVELEFTA.gif")
             picCharacter.Left -= 8
             gravity.Enabled = True
         End If
-        If key = 38 Then
+        If key = Keys.Up Then
             status = "up"
             picCharacter.Image = Image.FromFile("charJUMP.gif")
             picCharacter.Top -= 32
             gravity.Enabled = True
         End If
-        If key = 39 Then
+        If key = Keys.Right Then
             status = "right"
             picCharacter.Image = Image.FromFile("charMOVERIGHTA.gif")
             picCharacter.Left += 8
             gravity.Enabled = True
         End If
-        If key = 40 Then
+        If key = Keys.Down Then
             status = "down"
             picCharacter.Image = Image.FromFile("charBACKA.gif")
             picCharacter.Top += 8
